@@ -119,8 +119,8 @@ Public Class Form1
 
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
         ' Minimizing also hides the form, leaving only the tray icon, so the form must be shown
-        ' again before restoring.
-        If WindowState = FormWindowState.Minimized Then
+        ' again before restoring. A hidden form may report Normal, so it counts as minimized.
+        If WindowState = FormWindowState.Minimized Or Not Me.Visible Then
             Me.Show()
             WindowState = FormWindowState.Normal
             Me.Show()
