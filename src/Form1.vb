@@ -3,8 +3,8 @@ Public Class Form1
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
         PickFLV()
         ' AxShockwaveFlash2 was added to the panel first, so it covers AxShockwaveFlash1 in the
-        ' same filled area until it is hidden.
-        Me.AxShockwaveFlash2.Visible = False
+        ' same filled area until it is hidden, once the player plays.
+        If Me.AxShockwaveFlash1.Playing Then Me.AxShockwaveFlash2.Visible = False
 
 
     End Sub
@@ -27,7 +27,7 @@ Public Class Form1
         My.Application.Info.DirectoryPath +
         "\player.swf?file="
 
-        strAPP += strFile
+        strAPP += Uri.EscapeDataString(Replace(strFile, "\", "/"))
         strAPP = Replace(strAPP, "\", "/")
 
         With AxShockwaveFlash1
@@ -47,7 +47,7 @@ Public Class Form1
     Private Sub PickFLV()
 
         OpenFileDialog1.Filter = "All Media |*.swf;*.flv;*"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
         AxShockwaveFlash1.Movie = OpenFileDialog1.FileName
         AxShockwaveFlash1.Play()
         OpenFLV(OpenFileDialog1.FileName)
@@ -68,7 +68,7 @@ Public Class Form1
 
 
 
-        strAPP += stra
+        strAPP += Uri.EscapeDataString(Replace(stra, "\", "/"))
         strAPP = Replace(strAPP, "\", "/")
 
         With AxShockwaveFlash1
@@ -91,7 +91,7 @@ Public Class Form1
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
 
         OpenURL()
-        Me.AxShockwaveFlash2.Visible = False
+        If Me.AxShockwaveFlash1.Playing Then Me.AxShockwaveFlash2.Visible = False
 
 
     End Sub
@@ -145,6 +145,7 @@ Public Class Form1
     ''' End stops the process at once, without FormClosing or other close events.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        NotifyIcon1.Dispose()
         End
     End Sub
 

@@ -38,8 +38,8 @@ Public Class Form1Tests
     End Sub
 
     ' Answers the next modal dialog: types the text into its text box, if one is given, and presses its
-    ' default button.
-    Private Shared Sub Answer(ByVal text As String)
+    ' default button, or its cancel button.
+    Private Shared Sub Answer(ByVal text As String, Optional ByVal cancel As Boolean = False)
         Dim t As New Timer() With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each dlg As Form In Application.OpenForms
@@ -48,7 +48,8 @@ Public Class Form1Tests
                                        For Each c As Control In dlg.Controls
                                            If TypeOf c Is TextBox AndAlso text IsNot Nothing Then c.Text = text
                                        Next
-                                       dlg.AcceptButton.PerformClick()
+                                       Dim button As IButtonControl = If(cancel, dlg.CancelButton, dlg.AcceptButton)
+                                       button.PerformClick()
                                        Exit For
                                    End If
                                Next
@@ -87,10 +88,14 @@ Public Class Form1Tests
             Dim strFile As String = Path.Combine(NewFolder(), "clip.flv")
             File.WriteAllText(strFile, "")
             frm.OpenFileDialog1.FileName = strFile
+            Answer(Nothing, cancel:=True)
+            frm.OpenToolStripButton.PerformClick()
+            Assert.Equal("", frm.AxShockwaveFlash1.Movie)
+            Assert.True(frm.AxShockwaveFlash2.Visible)
             Answer(Nothing)
             frm.OpenToolStripButton.PerformClick()
             Assert.StartsWith("file:///", frm.AxShockwaveFlash1.Movie)
-            Assert.EndsWith("/player.swf?file=" & strFile.Replace("\", "/"), frm.AxShockwaveFlash1.Movie)
+            Assert.EndsWith("/player.swf?file=" & Uri.EscapeDataString(strFile), frm.AxShockwaveFlash1.Movie)
             Assert.Contains("autostart=true", frm.AxShockwaveFlash1.FlashVars)
             Assert.True(frm.AxShockwaveFlash1.Playing)
             Assert.False(frm.AxShockwaveFlash2.Visible)
@@ -104,9 +109,11 @@ Public Class Form1Tests
             Answer("")
             frm.SaveToolStripButton.PerformClick()
             Assert.Equal("", frm.AxShockwaveFlash1.Movie)
+            Assert.True(frm.AxShockwaveFlash2.Visible)
             Answer("http://localhost/song.mp3")
             frm.SaveToolStripButton.PerformClick()
-            Assert.EndsWith("/player.swf?file=http://localhost/song.mp3", frm.AxShockwaveFlash1.Movie)
+            Assert.EndsWith("/player.swf?file=http%3A%2F%2Flocalhost%2Fsong.mp3", frm.AxShockwaveFlash1.Movie)
+            Assert.False(frm.AxShockwaveFlash2.Visible)
             Assert.Contains("showdownload=true", frm.AxShockwaveFlash1.FlashVars)
             Assert.True(frm.AxShockwaveFlash1.Playing)
         End Sub)
