@@ -30,7 +30,7 @@ Partial Class Form1
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.NewToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.OpenToolStripButton = New System.Windows.Forms.ToolStripButton()
-        Me.SaveToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.OpenUrlToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
@@ -93,7 +93,7 @@ Partial Class Form1
         Me.ToolStrip1.BackColor = System.Drawing.SystemColors.InactiveCaption
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(32, 45)
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButton, Me.OpenToolStripButton, Me.SaveToolStripButton, Me.ToolStripButton3, Me.ToolStripButton2, Me.ToolStripButton1, Me.HelpToolStripButton})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButton, Me.OpenToolStripButton, Me.OpenUrlToolStripButton, Me.ToolStripButton3, Me.ToolStripButton2, Me.ToolStripButton1, Me.HelpToolStripButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(884, 25)
@@ -119,15 +119,15 @@ Partial Class Form1
         Me.OpenToolStripButton.Size = New System.Drawing.Size(36, 22)
         Me.OpenToolStripButton.Text = "&Open"
         '
-        'SaveToolStripButton
+        'OpenUrlToolStripButton
         '
-        Me.SaveToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.SaveToolStripButton.Image = My.Resources.Resources.youtube
-        Me.SaveToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.SaveToolStripButton.Margin = New System.Windows.Forms.Padding(7, 1, 0, 2)
-        Me.SaveToolStripButton.Name = "SaveToolStripButton"
-        Me.SaveToolStripButton.Size = New System.Drawing.Size(36, 22)
-        Me.SaveToolStripButton.Text = "Open URL"
+        Me.OpenUrlToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.OpenUrlToolStripButton.Image = My.Resources.Resources.youtube
+        Me.OpenUrlToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.OpenUrlToolStripButton.Margin = New System.Windows.Forms.Padding(7, 1, 0, 2)
+        Me.OpenUrlToolStripButton.Name = "OpenUrlToolStripButton"
+        Me.OpenUrlToolStripButton.Size = New System.Drawing.Size(36, 22)
+        Me.OpenUrlToolStripButton.Text = "Open URL"
         '
         'ToolStripButton3
         '
@@ -233,7 +233,7 @@ Partial Class Form1
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents OpenToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents SaveToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenUrlToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents HelpToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents AxShockwaveFlash1 As AxShockwaveFlashObjects.AxShockwaveFlash

@@ -88,7 +88,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+    Private Sub OpenUrlToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenUrlToolStripButton.Click
 
         OpenURL()
         If Me.AxShockwaveFlash1.Playing Then Me.AxShockwaveFlash2.Visible = False
