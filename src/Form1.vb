@@ -58,9 +58,9 @@ Public Class Form1
     Private Sub OpenURL()
 
 
-        Dim stra As String = InputBox("URL to YouTube or MP3 File:", )
+        Dim strURL As String = InputBox("URL to YouTube or MP3 File:")
         ' InputBox returns an empty string on Cancel as well as on blank input.
-        If stra = "" Then Return
+        If strURL = "" Then Return
 
         Dim strAPP As String = "file:///" +
         My.Application.Info.DirectoryPath +
@@ -68,7 +68,7 @@ Public Class Form1
 
 
 
-        strAPP += Uri.EscapeDataString(Replace(stra, "\", "/"))
+        strAPP += Uri.EscapeDataString(Replace(strURL, "\", "/"))
         strAPP = Replace(strAPP, "\", "/")
 
         With AxShockwaveFlash1
